@@ -1,0 +1,73 @@
+Imports System.Text
+
+Public Class frmUnicodeFinder
+
+    Private Sub frmUnicodeFinder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim installedFonts As New ArrayList
+        installedFonts.AddRange(FontFamily.Families)
+
+        For iTemp As Integer = 0 To installedFonts.Count - 1
+            Dim Temp As String = installedFonts.Item(iTemp).ToString
+            ' Takes the name after "=" and drops the closing "]", e.g. "[FontFamily: Name=Arial]"
+            ' gives "Arial".
+            Temp = Temp.Substring(Temp.IndexOf("=") + 1, Temp.Length - 2 - Temp.IndexOf("="))
+            cboFontSource.Items.Add(Temp)
+        Next
+
+        ' Gives -1 when the font is missing, which leaves the list unselected.
+        Dim iDefaultIndex As Integer = cboFontSource.Items.IndexOf("Times New Roman")
+        cboFontSource.SelectedIndex = iDefaultIndex
+        txtInput.Select()
+
+    End Sub
+
+    Private Sub cmdFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFind.Click
+        Dim iCodePoint As Integer
+        ' The added space is always the last item, so even empty input shows 32 and 20.
+        Dim sTemp As String = Me.txtInput.Text & " "
+        Dim sbDecimal As New Text.StringBuilder()
+        Dim sbHexadecimal As New Text.StringBuilder()
+        Dim sbSplitChar As New Text.StringBuilder()
+        Dim surr As Boolean
+
+        iCodePoint = 0
+        Do While iCodePoint < sTemp.Length
+            ' Joins a surrogate pair into one code point, e.g. U+D83D U+DE00 gives 128512 (1F600).
+            ' A lone surrogate throws ArgumentException.
+            Dim lSurrogates As Integer = Char.ConvertToUtf32(sTemp, iCodePoint)
+
+            sbSplitChar.Append(sTemp.Chars(iCodePoint))
+            sbDecimal.Append(lSurrogates.ToString())
+            sbHexadecimal.Append(lSurrogates.ToString("X"))
+
+            If iCodePoint < sTemp.Length - 1 Then
+                sbSplitChar.Append(" + ")
+                sbDecimal.Append(" + ")
+                sbHexadecimal.Append(" + ")
+            End If
+
+            surr = Char.IsSurrogatePair(sTemp, iCodePoint)
+
+            ' Skip the low surrogate of a pair, or ConvertToUtf32 would be called on it alone.
+            If surr = True Then
+                iCodePoint += 2
+            Else
+                iCodePoint += 1
+            End If
+
+        Loop
+
+        If sbSplitChar.ToString().EndsWith(" + ") Then
+            txtSplitChar.Text = sbSplitChar.ToString().TrimEnd(" "c).TrimEnd("+"c)
+            txtUnicodeDecimal.Text = sbDecimal.ToString().TrimEnd(" "c).TrimEnd("+"c)
+            txtUnicodeHexaDecimal.Text = sbHexadecimal.ToString().TrimEnd(" "c).TrimEnd("+"c)
+
+        Else
+            txtSplitChar.Text = sbSplitChar.ToString()
+            txtUnicodeDecimal.Text = sbDecimal.ToString()
+            txtUnicodeHexaDecimal.Text = sbHexadecimal.ToString()
+        End If
+
+    End Sub
+
+End Class
