@@ -36,7 +36,7 @@ Public Class frmUnicodeFinder
             ' A lone surrogate throws ArgumentException.
             Dim lSurrogates As Integer = Char.ConvertToUtf32(sTemp, iCodePoint)
 
-            sbSplitChar.Append(sTemp.Chars(iCodePoint))
+            sbSplitChar.Append(Char.ConvertFromUtf32(lSurrogates))
             sbDecimal.Append(lSurrogates.ToString())
             sbHexadecimal.Append(lSurrogates.ToString("X"))
 

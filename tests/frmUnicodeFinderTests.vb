@@ -13,4 +13,26 @@ Public Class frmUnicodeFinderTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Find_SplitsByCodePointsWithValues()
+        Using frm As New UnicodeFinder.frmUnicodeFinder
+            frm.Show()
+            frm.txtInput.Text = "A" & ChrW(&HE9) & Char.ConvertFromUtf32(&H1F600) & "z"
+            frm.cmdFind.PerformClick()
+            Assert.Equal("A + " & ChrW(&HE9) & " + " & Char.ConvertFromUtf32(&H1F600) & " + z +  ", frm.txtSplitChar.Text)
+            Assert.Equal("65 + 233 + 128512 + 122 + 32", frm.txtUnicodeDecimal.Text)
+            Assert.Equal("41 + E9 + 1F600 + 7A + 20", frm.txtUnicodeHexaDecimal.Text)
+
+            ' Empty input still shows the space that is always the last item.
+            frm.txtInput.Text = ""
+            frm.cmdFind.PerformClick()
+            Assert.Equal(" ", frm.txtSplitChar.Text)
+            Assert.Equal("32", frm.txtUnicodeDecimal.Text)
+            Assert.Equal("20", frm.txtUnicodeHexaDecimal.Text)
+
+            frm.txtInput.Text = ChrW(&HD83D)
+            Assert.Throws(Of ArgumentException)(Sub() frm.cmdFind.PerformClick())
+        End Using
+    End Sub
+
 End Class
