@@ -70,4 +70,13 @@ Public Class frmUnicodeFinder
 
     End Sub
 
+    Private Sub cmdClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClear.Click
+        txtInput.Text = ""
+        txtSplitChar.Text = ""
+        txtUnicodeDecimal.Text = ""
+        txtUnicodeHexaDecimal.Text = ""
+        txtInput.Select()
+
+    End Sub
+
 End Class

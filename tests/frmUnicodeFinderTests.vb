@@ -35,4 +35,18 @@ Public Class frmUnicodeFinderTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Clear_EmptiesInputAndResults()
+        Using frm As New UnicodeFinder.frmUnicodeFinder
+            frm.Show()
+            frm.txtInput.Text = "abc"
+            frm.cmdFind.PerformClick()
+            frm.cmdClear.PerformClick()
+            Assert.Equal("", frm.txtInput.Text)
+            Assert.Equal("", frm.txtSplitChar.Text)
+            Assert.Equal("", frm.txtUnicodeDecimal.Text)
+            Assert.Equal("", frm.txtUnicodeHexaDecimal.Text)
+        End Using
+    End Sub
+
 End Class
