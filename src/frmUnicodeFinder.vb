@@ -79,4 +79,12 @@ Public Class frmUnicodeFinder
 
     End Sub
 
+    Private Sub cboFontSource_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboFontSource.SelectedIndexChanged, fontSizeSource.ValueChanged
+        ' With no family selected, the input keeps its family and takes the new size.
+        Dim sFontName As String = txtInput.Font.Name
+        If cboFontSource.SelectedIndex <> -1 Then sFontName = cboFontSource.SelectedItem.ToString
+        txtInput.Font = New Font(sFontName, fontSizeSource.Value)
+
+    End Sub
+
 End Class

@@ -49,4 +49,22 @@ Public Class frmUnicodeFinderTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Font_ListAndSizeSetInputFont()
+        Using frm As New UnicodeFinder.frmUnicodeFinder
+            frm.Show()
+            frm.cboFontSource.SelectedIndex = frm.cboFontSource.Items.Count - 1
+            frm.fontSizeSource.Value = 20
+            Assert.Equal(frm.cboFontSource.Items(frm.cboFontSource.Items.Count - 1), frm.txtInput.Font.Name)
+            Assert.Equal(20.0F, frm.txtInput.Font.Size)
+
+            ' With no family selected the size still applies, to the family the input has.
+            Dim sFamily As String = frm.txtInput.Font.Name
+            frm.cboFontSource.SelectedIndex = -1
+            frm.fontSizeSource.Value = 30
+            Assert.Equal(sFamily, frm.txtInput.Font.Name)
+            Assert.Equal(30.0F, frm.txtInput.Font.Size)
+        End Using
+    End Sub
+
 End Class
