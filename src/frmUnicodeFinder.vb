@@ -22,37 +22,37 @@ Public Class frmUnicodeFinder
     End Sub
 
     Private Sub cmdFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFind.Click
-        Dim iCodePoint As Integer
+        Dim iIndex As Integer
         ' The added space is always the last item, so even empty input shows 32 and 20.
-        Dim sTemp As String = Me.txtInput.Text & " "
+        Dim sInput As String = Me.txtInput.Text & " "
         Dim sbDecimal As New Text.StringBuilder()
         Dim sbHexadecimal As New Text.StringBuilder()
         Dim sbSplitChar As New Text.StringBuilder()
         Dim surr As Boolean
 
-        iCodePoint = 0
-        Do While iCodePoint < sTemp.Length
+        iIndex = 0
+        Do While iIndex < sInput.Length
             ' Joins a surrogate pair into one code point, e.g. U+D83D U+DE00 gives 128512 (1F600).
             ' A lone surrogate throws ArgumentException.
-            Dim lSurrogates As Integer = Char.ConvertToUtf32(sTemp, iCodePoint)
+            Dim iCodePoint As Integer = Char.ConvertToUtf32(sInput, iIndex)
 
-            sbSplitChar.Append(Char.ConvertFromUtf32(lSurrogates))
-            sbDecimal.Append(lSurrogates.ToString())
-            sbHexadecimal.Append(lSurrogates.ToString("X"))
+            sbSplitChar.Append(Char.ConvertFromUtf32(iCodePoint))
+            sbDecimal.Append(iCodePoint.ToString())
+            sbHexadecimal.Append(iCodePoint.ToString("X"))
 
-            If iCodePoint < sTemp.Length - 1 Then
+            If iIndex < sInput.Length - 1 Then
                 sbSplitChar.Append(" + ")
                 sbDecimal.Append(" + ")
                 sbHexadecimal.Append(" + ")
             End If
 
-            surr = Char.IsSurrogatePair(sTemp, iCodePoint)
+            surr = Char.IsSurrogatePair(sInput, iIndex)
 
             ' Skip the low surrogate of a pair, or ConvertToUtf32 would be called on it alone.
             If surr = True Then
-                iCodePoint += 2
+                iIndex += 2
             Else
-                iCodePoint += 1
+                iIndex += 1
             End If
 
         Loop
