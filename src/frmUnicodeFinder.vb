@@ -15,8 +15,7 @@ Public Class frmUnicodeFinder
         Next
 
         ' Gives -1 when the font is missing, which leaves the list unselected.
-        Dim iDefaultIndex As Integer = cboFontSource.Items.IndexOf("Times New Roman")
-        cboFontSource.SelectedIndex = iDefaultIndex
+        cboFontSource.SelectedIndex = cboFontSource.Items.IndexOf("Times New Roman")
         txtInput.Select()
 
     End Sub
@@ -28,7 +27,6 @@ Public Class frmUnicodeFinder
         Dim sbDecimal As New Text.StringBuilder()
         Dim sbHexadecimal As New Text.StringBuilder()
         Dim sbSplitChar As New Text.StringBuilder()
-        Dim surr As Boolean
 
         iIndex = 0
         Do While iIndex < sInput.Length
@@ -46,10 +44,8 @@ Public Class frmUnicodeFinder
                 sbHexadecimal.Append(" + ")
             End If
 
-            surr = Char.IsSurrogatePair(sInput, iIndex)
-
             ' Skip the low surrogate of a pair, or ConvertToUtf32 would be called on it alone.
-            If surr = True Then
+            If Char.IsSurrogatePair(sInput, iIndex) Then
                 iIndex += 2
             Else
                 iIndex += 1
