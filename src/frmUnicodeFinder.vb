@@ -6,12 +6,12 @@ Public Class frmUnicodeFinder
         Dim installedFonts As New ArrayList
         installedFonts.AddRange(FontFamily.Families)
 
-        For iTemp As Integer = 0 To installedFonts.Count - 1
-            Dim Temp As String = installedFonts.Item(iTemp).ToString
+        For iFont As Integer = 0 To installedFonts.Count - 1
+            Dim sFontName As String = installedFonts.Item(iFont).ToString
             ' Takes the name after "=" and drops the closing "]", e.g. "[FontFamily: Name=Arial]"
             ' gives "Arial".
-            Temp = Temp.Substring(Temp.IndexOf("=") + 1, Temp.Length - 2 - Temp.IndexOf("="))
-            cboFontSource.Items.Add(Temp)
+            sFontName = sFontName.Substring(sFontName.IndexOf("=") + 1, sFontName.Length - 2 - sFontName.IndexOf("="))
+            cboFontSource.Items.Add(sFontName)
         Next
 
         ' Gives -1 when the font is missing, which leaves the list unselected.
