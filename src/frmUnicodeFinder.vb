@@ -24,9 +24,9 @@ Public Class frmUnicodeFinder
         Dim iIndex As Integer
         ' The added space is always the last item, so even empty input shows 32 and 20.
         Dim sInput As String = Me.txtInput.Text & " "
-        Dim sbDecimal As New Text.StringBuilder()
-        Dim sbHexadecimal As New Text.StringBuilder()
-        Dim sbSplitChar As New Text.StringBuilder()
+        Dim sbDecimal As New StringBuilder()
+        Dim sbHexadecimal As New StringBuilder()
+        Dim sbSplitChar As New StringBuilder()
 
         iIndex = 0
         Do While iIndex < sInput.Length
